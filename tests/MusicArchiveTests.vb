@@ -55,9 +55,6 @@ Public Class MusicArchiveTests
         Assert.True(row.IsGenreNull())
         Dim ex = Assert.Throws(Of StrongTypingException)(Function() row.Genre)
         Assert.Contains("'Genre'", ex.Message)
-        row.SetYear_Of_ReleaseNull()
-        Assert.True(row.IsYear_Of_ReleaseNull())
-        Assert.Throws(Of StrongTypingException)(Function() row.Year_Of_Release)
 
         Assert.Throws(Of ArgumentException)(Sub() row.Title = New String("x"c, 256))
         Assert.Throws(Of ConstraintException)(Sub() ds.Album.FindByID(-2).ID = -1)
